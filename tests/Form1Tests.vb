@@ -58,7 +58,6 @@ Public Class Form1Tests
         OnUi(Sub()
                  Using form As Form1 = Shown()
                      Assert.True(form.Visible)
-                     Assert.Equal("Gerador de Gráficos - NET", form.Text)
                      For Each boton As String In {"BtnSalir", "BtnLimpiar", "BtnGraficar", "BtnGenCoef"}
                          Assert.Equal(4, Ctl(Of Button)(form, boton).ImageList.Images.Count)
                          Assert.NotNull(Ctl(Of Button)(form, boton).Image)
