@@ -124,7 +124,6 @@ Public Class Form1Tests
                  Using form As Form1 = Shown()
                      Ctl(Of TextBox)(form, "TextBox1").Text = "MaximoY: 1"
                      Ctl(Of TextBox)(form, "TextBox2").Text = "MinimoY: 0"
-                     Ctl(Of ProgressBar)(form, "ProgressBar1").Maximum = 6
                      Ctl(Of ProgressBar)(form, "ProgressBar1").Value = 6
                      Ctl(Of Button)(form, "BtnGenCoef").Enabled = False
                      Ctl(Of Button)(form, "BtnSalir").Enabled = False
