@@ -51,8 +51,9 @@ Public Class Form1
         PictureBox1.Location = New Point(Me.Location.X + 40, Me.Location.Y + 20)
         PictureBox1.Size = New Size(Me.ClientSize.Width - 200, Me.ClientSize.Height - 130)
         ' Fills the coefficient boxes at load. Several are left blank in the designer, and blank
-        ' boxes would fail to parse in NetFuncion.
-        BtnGenCoef.PerformClick()
+        ' boxes would fail to parse in NetFuncion. The handler is called directly because
+        ' PerformClick does nothing while the form is not yet visible.
+        BtnGenCoef_Click(BtnGenCoef, EventArgs.Empty)
     End Sub
     Public Sub Cuadricula()
         ' CreateGraphics output is not kept, so any repaint or the Invalidate in BtnLimpiar_Click
