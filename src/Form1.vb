@@ -58,15 +58,17 @@ Public Class Form1
     Public Sub Cuadricula()
         ' CreateGraphics output is not kept, so any repaint or the Invalidate in BtnLimpiar_Click
         ' erases it.
-        PictureBox1.CreateGraphics().DrawLine(New Pen(Color.Red, 3), New PointF((PictureBox1.Width / 2), 0), New PointF((PictureBox1.Width / 2), PictureBox1.Height))
-        PictureBox1.CreateGraphics().DrawLine(New Pen(Color.Red, 3), New PointF(0, (PictureBox1.Height / 2)), New PointF(PictureBox1.Width, (PictureBox1.Height / 2)))
-        Dim i As Integer
-        For i = 0 To PictureBox1.Height Step +10
-            PictureBox1.CreateGraphics().DrawLine(New Pen(SystemColors.Highlight, 1), New Point(0, i), New Point(PictureBox1.Width, i))
-        Next i
-        For i = 0 To PictureBox1.Width Step +10
-            PictureBox1.CreateGraphics().DrawLine(New Pen(SystemColors.Highlight, 1), New Point(i, 0), New Point(i, PictureBox1.Height))
-        Next i
+        Using lienzo As Graphics = PictureBox1.CreateGraphics(), ejes As New Pen(Color.Red, 3), lineas As New Pen(SystemColors.Highlight, 1)
+            lienzo.DrawLine(ejes, New PointF((PictureBox1.Width / 2), 0), New PointF((PictureBox1.Width / 2), PictureBox1.Height))
+            lienzo.DrawLine(ejes, New PointF(0, (PictureBox1.Height / 2)), New PointF(PictureBox1.Width, (PictureBox1.Height / 2)))
+            Dim i As Integer
+            For i = 0 To PictureBox1.Height Step +10
+                lienzo.DrawLine(lineas, New Point(0, i), New Point(PictureBox1.Width, i))
+            Next i
+            For i = 0 To PictureBox1.Width Step +10
+                lienzo.DrawLine(lineas, New Point(i, 0), New Point(i, PictureBox1.Height))
+            Next i
+        End Using
     End Sub
 
 
@@ -171,11 +173,13 @@ Public Class Form1
             conty = yi + (((((yf - yi) * (y - min)) / (max - min)) ^ 2) ^ 0.5)
             Dim XXX_trad As New PointF(contx - 40, (PictureBox1.Height - conty) + 10)
 
-            Try
-                PictureBox1.CreateGraphics().DrawLine(New Pen(Color.Green, 3), XXX, XXX_trad)
-            Catch ex As Exception
-                PictureBox1.CreateGraphics().DrawLine(New Pen(Color.Green, 3), 0, 0, 0, 0)
-            End Try
+            Using lienzo As Graphics = PictureBox1.CreateGraphics(), lapiz As New Pen(Color.Green, 3)
+                Try
+                    lienzo.DrawLine(lapiz, XXX, XXX_trad)
+                Catch ex As Exception
+                    lienzo.DrawLine(lapiz, 0, 0, 0, 0)
+                End Try
+            End Using
         Next
         BtnLimpiar.Enabled = True
         ' Redraws the grid so it lies on top of the curve.
