@@ -140,6 +140,12 @@ Public Class Form1
         xfr = CSng(TxtXfin.Text)
         min = minimo()
         max = Maximo()
+        ' DoEvents while drawing lets clicks and edits through, and NetFuncion rereads the boxes on
+        ' each step, so Graficar and the boxes stay locked until the curve is drawn.
+        BtnGraficar.Enabled = False
+        For Each caja As Control In Controls
+            If TypeOf caja Is TextBox Then caja.Enabled = False
+        Next
         Application.DoEvents()
 
         ProgressBar1.Maximum = (Math.Abs(xfr - xir))            'Preparando la barra de progreso
@@ -181,6 +187,10 @@ Public Class Form1
                 End Try
             End Using
         Next
+        For Each caja As Control In Controls
+            If TypeOf caja Is TextBox Then caja.Enabled = True
+        Next
+        BtnGraficar.Enabled = True
         BtnLimpiar.Enabled = True
         ' Redraws the grid so it lies on top of the curve.
         Cuadricula()

@@ -90,7 +90,18 @@ Public Class Form1Tests
                  Using form As Form1 = Shown()
                      ' f(x) = x on 0..0.01: 100 steps of 0.0001.
                      Fill(form, "1 1 0 1 0 0 1 0 0 1 0", 0, 0.01)
+                     ' A tick while the curve is drawn sees whether a click or an edit could get through.
+                     Dim abiertos As New List(Of Boolean)
+                     Dim vigia As New Timer With {.Interval = 1}
+                     AddHandler vigia.Tick, Sub()
+                                                vigia.Stop()
+                                                abiertos.Add(Ctl(Of Button)(form, "BtnGraficar").Enabled OrElse Ctl(Of TextBox)(form, "TextA").Enabled)
+                                            End Sub
+                     vigia.Start()
                      Ctl(Of Button)(form, "BtnGraficar").PerformClick()
+                     vigia.Dispose()
+                     Assert.Equal({False}, abiertos)
+                     Assert.True(Ctl(Of Button)(form, "BtnGraficar").Enabled AndAlso Ctl(Of TextBox)(form, "TextA").Enabled)
                      Dim maximoY As String = Ctl(Of TextBox)(form, "TextBox1").Text
                      Dim minimoY As String = Ctl(Of TextBox)(form, "TextBox2").Text
                      Assert.StartsWith("MaximoY: ", maximoY)
