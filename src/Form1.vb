@@ -171,17 +171,17 @@ Public Class Form1
             ' xi and yi are the box's position on the form, so -40 and +10 shift the point back
             ' toward the box's own coordinates. Height - conty flips the axis so larger y draws
             ' higher. Moving the box in Form1_Load changes what these offsets must be.
-            Dim XXX As New PointF(contx - 40, (PictureBox1.Height - conty) + 10)
+            Dim punto As New PointF(contx - 40, (PictureBox1.Height - conty) + 10)
 
             x = t + paso
             y = NetFuncion(t + paso)
             contx = xi + (((((xf - xi) * (x - xir)) / (xfr - xir)) ^ 2) ^ 0.5)
             conty = yi + (((((yf - yi) * (y - min)) / (max - min)) ^ 2) ^ 0.5)
-            Dim XXX_trad As New PointF(contx - 40, (PictureBox1.Height - conty) + 10)
+            Dim puntoSiguiente As New PointF(contx - 40, (PictureBox1.Height - conty) + 10)
 
             Using lienzo As Graphics = PictureBox1.CreateGraphics(), lapiz As New Pen(Color.Green, 3)
                 Try
-                    lienzo.DrawLine(lapiz, XXX, XXX_trad)
+                    lienzo.DrawLine(lapiz, punto, puntoSiguiente)
                 Catch ex As Exception
                     lienzo.DrawLine(lapiz, 0, 0, 0, 0)
                 End Try
