@@ -131,7 +131,7 @@ Public Class Form1
         x = 0
 
         Dim t, contx As Single
-        Dim xi, xf, xir, xfr, yi, yf, yir, yfr, max, min As Single
+        Dim xi, xf, xir, xfr, yi, yf, max, min As Single
         xi = PictureBox1.Location.X
         xf = xi + PictureBox1.Size.Width
         yi = PictureBox1.Location.Y
